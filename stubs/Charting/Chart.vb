@@ -206,6 +206,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public ReadOnly Property Series As SeriesCollection
 
         Private ReadOnly tip As New ToolTip
+        Private tipText As String = ""
         Private zoomed, dragging As Boolean
         Private zoomFirst, zoomLast, dragFrom, dragTo As Integer
 
@@ -313,9 +314,18 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                 Dim hit = HitTest(e.X, e.Y)
                 Dim text = ""
                 If hit.ChartElementType = ChartElementType.DataPoint Then text = Series(0).ToolTip.Replace("#INDEX", hit.PointIndex.ToString())
-                If text <> tip.GetToolTip(Me) Then tip.SetToolTip(Me, text)
+                If text <> tipText Then
+                    tipText = text
+                    If text = "" Then tip.Hide(Me) Else tip.Show(text, Me, e.X + 10, e.Y + 15)
+                End If
             End If
             MyBase.OnMouseMove(e)
+        End Sub
+
+        Protected Overrides Sub OnMouseLeave(ByVal e As EventArgs)
+            tipText = ""
+            tip.Hide(Me)
+            MyBase.OnMouseLeave(e)
         End Sub
 
         Protected Overrides Sub OnMouseUp(ByVal e As MouseEventArgs)
