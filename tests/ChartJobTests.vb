@@ -4,6 +4,17 @@ Public Class ChartJobTests
 
     <Fact>
     Sub StartShowsFourChartsAndTheAboutWindow()
+        Dim started As Form = Nothing
+        Dim timer As New Timer With {.Interval = 300}
+        AddHandler timer.Tick, Sub()
+                                   timer.Stop()
+                                   started = Application.OpenForms(0)
+                                   started.Close()
+                               End Sub
+        timer.Start()
+        Dim app As New Global.WindowsApplication1.My.MyApplication
+        app.Run({})
+        Assert.IsType(Of Form1)(started)
         Using form = OpenForm()
             Assert.Equal("AnalyseurLPT", form.Text)
             For Each chart In {form.Chart1, form.Chart2, form.Chart3, form.Chart4}
