@@ -167,7 +167,7 @@ Public Class Form1
             End If
         Next
 
-        texte = MaStopWatch.Elapsed.ToString().Substring(6)
+        texte = Str(MaStopWatch.Elapsed.TotalSeconds)
         tempstotal = Val(texte) * 1000000
 
         My.Computer.Audio.Play("listeclick.wav", AudioPlayMode.WaitToComplete)
@@ -229,6 +229,7 @@ Public Class Form1
             plusetroit = TextBox1.Text
             plusetroitpos = -1
             z = plusetroit
+            cpt = 0
             For Each point As DataVisualization.Charting.DataPoint In Chart2.Series(0).Points
                 plusetroitpos += 1
                 If point.YValues(0) = step1 Then
@@ -252,6 +253,7 @@ Public Class Form1
             plusetroit = TextBox1.Text
             plusetroitpos = -1
             z = plusetroit
+            cpt = 0
             For Each point As DataVisualization.Charting.DataPoint In Chart3.Series(0).Points
                 plusetroitpos += 1
                 If point.YValues(0) = step1 Then
@@ -275,6 +277,7 @@ Public Class Form1
             plusetroit = TextBox1.Text
             plusetroitpos = -1
             z = plusetroit
+            cpt = 0
             For Each point As DataVisualization.Charting.DataPoint In Chart4.Series(0).Points
                 plusetroitpos += 1
                 If point.YValues(0) = step1 Then
@@ -328,7 +331,7 @@ Public Class Form1
             tab1(i) = chiffre
         Next
 
-        texte = MaStopWatch.Elapsed.ToString().Substring(6)
+        texte = Str(MaStopWatch.Elapsed.TotalSeconds)
         tempstotal = Val(texte) * 1000000
         Label1.Text = tempstotal.ToString & " µS pour " & TextBox1.Text & " mesures = 1 mesure toutes les " & tempstotal / TextBox1.Text & " µS."
 
@@ -453,12 +456,15 @@ Public Class Form1
         Label9.Refresh()
         ProgressBar1.Visible = True
         i = 0
-        While Not EOF(1)
-            Input(1, tab1(i))
-            i += 1
-            ProgressBar1.Value = i
-        End While
-        FileClose(1)
+        Try
+            While Not EOF(1)
+                Input(1, tab1(i))
+                i += 1
+                ProgressBar1.Value = i
+            End While
+        Finally
+            FileClose(1)
+        End Try
 
         Chart1.Series.Clear()
         Chart1.Series.Add("Series1")
@@ -652,12 +658,15 @@ Public Class Form1
         Label9.Refresh()
         ProgressBar2.Visible = True
         i = 0
-        While Not EOF(1)
-            Input(1, tab2(i))
-            i += 1
-            ProgressBar2.Value = i
-        End While
-        FileClose(1)
+        Try
+            While Not EOF(1)
+                Input(1, tab2(i))
+                i += 1
+                ProgressBar2.Value = i
+            End While
+        Finally
+            FileClose(1)
+        End Try
 
         Chart2.Series.Clear()
         Chart2.Series.Add("Series1")
@@ -686,12 +695,15 @@ Public Class Form1
         Label9.Refresh()
         ProgressBar3.Visible = True
         i = 0
-        While Not EOF(1)
-            Input(1, tab3(i))
-            i += 1
-            ProgressBar3.Value = i
-        End While
-        FileClose(1)
+        Try
+            While Not EOF(1)
+                Input(1, tab3(i))
+                i += 1
+                ProgressBar3.Value = i
+            End While
+        Finally
+            FileClose(1)
+        End Try
 
         Chart3.Series.Clear()
         Chart3.Series.Add("Series1")
@@ -720,12 +732,15 @@ Public Class Form1
         Label9.Refresh()
         ProgressBar4.Visible = True
         i = 0
-        While Not EOF(1)
-            Input(1, tab4(i))
-            i += 1
-            ProgressBar4.Value = i
-        End While
-        FileClose(1)
+        Try
+            While Not EOF(1)
+                Input(1, tab4(i))
+                i += 1
+                ProgressBar4.Value = i
+            End While
+        Finally
+            FileClose(1)
+        End Try
 
         Chart4.Series.Clear()
         Chart4.Series.Add("Series1")
@@ -759,6 +774,7 @@ Public Class Form1
         Chart1.BackColor = Color.PaleGoldenrod
         Chart1.SaveImage(stream, Drawing.Imaging.ImageFormat.Jpeg)
         Chart1.BackColor = Color.White
+        stream.Position = 0
         Panel3.BackgroundImage = Bitmap.FromStream(stream)
     End Sub
 
@@ -769,6 +785,7 @@ Public Class Form1
         Chart2.BackColor = Color.PaleGoldenrod
         Chart2.SaveImage(stream, Drawing.Imaging.ImageFormat.Jpeg)
         Chart2.BackColor = Color.White
+        stream.Position = 0
         Panel4.BackgroundImage = Bitmap.FromStream(stream)
     End Sub
 
@@ -779,6 +796,7 @@ Public Class Form1
         Chart3.BackColor = Color.PaleGoldenrod
         Chart3.SaveImage(stream, Drawing.Imaging.ImageFormat.Jpeg)
         Chart3.BackColor = Color.White
+        stream.Position = 0
         Panel5.BackgroundImage = Bitmap.FromStream(stream)
     End Sub
 
@@ -789,6 +807,7 @@ Public Class Form1
         Chart4.BackColor = Color.PaleGoldenrod
         Chart4.SaveImage(stream, Drawing.Imaging.ImageFormat.Jpeg)
         Chart4.BackColor = Color.White
+        stream.Position = 0
         Panel6.BackgroundImage = Bitmap.FromStream(stream)
     End Sub
 
@@ -878,13 +897,9 @@ Public Class Form1
             ProgressBar1.Value = i
         Next
 
-        If valeur1 <> tab1(itemposition) Then
-            Write(1, occurences, valeur1)
-            temp(itemposition) = occurences
-            tabvaleurs(itemposition) = valeur1
-        Else
-            itemposition -= 1
-        End If
+        Write(1, occurences, valeur1)
+        temp(itemposition) = occurences
+        tabvaleurs(itemposition) = valeur1
         ReDim Preserve temp(itemposition)
         ReDim Preserve tabvaleurs(itemposition)
 
@@ -893,10 +908,10 @@ Public Class Form1
             For i = 0 To itemposition
                 valeur1 = temp(i)
                 coef = valeur1 / 10
-                occurences = 1
-                plusgros = valeur1
+                occurences = 0
+                plusgros = 0
 
-                For t = 1 To itemposition
+                For t = 0 To itemposition
                     If Math.Abs(temp(t) - valeur1) < coef Then
                         plusgros += temp(t)
                         occurences += 1
@@ -906,7 +921,7 @@ Public Class Form1
 
                 plusgros = Math.Round(plusgros / occurences)
 
-                For t = 1 To itemposition
+                For t = 0 To itemposition
                     If temp(t) = 0 Then
                         temp(t) = plusgros
                     End If
@@ -1035,7 +1050,7 @@ Public Class Form1
         Next
 
 
-        While Not Len(textebinaire) Mod 4 = 0
+        While Not Len(textebinaire) Mod 8 = 0
             textebinaire &= "0"
         End While
 

@@ -47,7 +47,10 @@ Public Class FileTests
         Assert.Contains(" Donc 1 bit = 7 steps de ", report)
         Assert.Contains("41 42 ", report)
         Assert.Contains("ASCII :" & vbCrLf & vbCrLf & "AB", report)
-        Assert.Contains("ASCII :" & vbCrLf & vbCrLf & "AB", AnalyseAB(9, True))
+        Dim automatic = AnalyseAB(9, True)
+        Assert.Contains("ASCII :" & vbCrLf & vbCrLf & "AB", automatic)
+        ' The last run is kept whatever the sample at its run index (here a 0 like the run).
+        Assert.Contains("OBTENUES :" & vbCrLf & vbCrLf & "0,1,0,0,0,0,0,1,0,1,0,0,0,0,1,0," & vbCrLf, automatic)
     End Sub
 
     <Fact>
