@@ -29,7 +29,6 @@ Public Class Form1
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim MaStopWatch As New Stopwatch
-        Dim texte As String
         Dim condition As Boolean
         Dim hwnd As IntPtr
         Dim i, t, x, valtemp As Integer
@@ -167,8 +166,7 @@ Public Class Form1
             End If
         Next
 
-        texte = Str(MaStopWatch.Elapsed.TotalSeconds)
-        tempstotal = Val(texte) * 1000000
+        tempstotal = MaStopWatch.Elapsed.TotalSeconds * 1000000
 
         My.Computer.Audio.Play("listeclick.wav", AudioPlayMode.WaitToComplete)
         Label9.Text = "> AFFICHAGE ..."
@@ -304,7 +302,6 @@ Public Class Form1
         Dim i As Integer
         Dim MaRand As New Random
         Dim chiffre As Double
-        Dim texte As String
 
         ReDim tab1(CInt(TextBox1.Text) - 1)
 
@@ -331,8 +328,7 @@ Public Class Form1
             tab1(i) = chiffre
         Next
 
-        texte = Str(MaStopWatch.Elapsed.TotalSeconds)
-        tempstotal = Val(texte) * 1000000
+        tempstotal = MaStopWatch.Elapsed.TotalSeconds * 1000000
         Label1.Text = tempstotal.ToString & " µS pour " & TextBox1.Text & " mesures = 1 mesure toutes les " & tempstotal / TextBox1.Text & " µS."
 
         MaStopWatch.Reset()
