@@ -30,7 +30,7 @@ Public Class Form1
 
         Dim MaStopWatch As New Stopwatch
         Dim condition As Boolean
-        Dim hwnd As IntPtr
+        Dim hProcess As IntPtr
         Dim i, t, x, valtemp As Integer
         Dim masterport As Short
 
@@ -95,7 +95,7 @@ Public Class Form1
             masterport = 64
         End If
 
-        hwnd = Process.GetCurrentProcess().Handle
+        hProcess = Process.GetCurrentProcess().Handle
 
         If RadioButton1.Checked = False Then
 
@@ -139,7 +139,7 @@ Public Class Form1
             Label9.Refresh()
         End If
 
-        SetPriorityClass(hwnd, &H100)
+        SetPriorityClass(hProcess, ProcessPriorityClass.RealTime)
         MaStopWatch.Start()
 
         For i = t To nbremesures - 1
@@ -174,7 +174,7 @@ Public Class Form1
         Label1.Text = tempstotal.ToString & " µS pour " & TextBox1.Text & " mesures = 1 mesure toutes les " & tempstotal / TextBox1.Text & " µS."
 
         MaStopWatch.Reset()
-        SetPriorityClass(hwnd, &H20)
+        SetPriorityClass(hProcess, ProcessPriorityClass.Normal)
 
         If CheckBox1.Checked Then Chart1.Series("Series1").Points.DataBindY(tab1)
         If CheckBox2.Checked Then Chart2.Series("Series1").Points.DataBindY(tab2)
