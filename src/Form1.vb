@@ -837,11 +837,9 @@ Public Class Form1
 
     Private Sub Button22_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button22.Click
         Dim i, t, itemposition, occurences, plusgrocpt, plusgros, z, coef, valeur1, nbremesures, longueur As Integer
-        Dim temp(99) As Integer
-        ReDim temp(tab1.GetLength(0) - 1)
+        Dim temp(tab1.GetLength(0) - 1) As Integer
         Dim valafficher() As Object
-        Dim tabvaleurs(99) As Integer
-        ReDim tabvaleurs(tab1.GetLength(0) - 1)
+        Dim tabvaleurs(tab1.GetLength(0) - 1) As Integer
         Dim textebinaire As String
         Dim hexadeccimal As String
         Dim y As Object
