@@ -1,6 +1,6 @@
 Imports System.Drawing
 
-Public Class ChartJobTests
+Public Class ChartTests
 
     <Fact>
     Sub StartShowsFourChartsAndTheAboutWindow()
